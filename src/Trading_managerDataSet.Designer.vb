@@ -4,9 +4,201 @@ Option Explicit On
 Partial Public Class Trading_managerDataSet
     Inherits Global.System.Data.DataSet
     
+    Private tabledeposits As depositsDataTable
+    
+    Private tableparameters As parametersDataTable
+    
+    Private tableparameters_sums As parameters_sumsDataTable
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Public Sub New()
+        MyBase.New
+        Me.BeginInit
+        Me.InitClass
+        Me.EndInit
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Public ReadOnly Property deposits() As depositsDataTable
+        Get
+            Return Me.tabledeposits
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Public ReadOnly Property parameters() As parametersDataTable
+        Get
+            Return Me.tableparameters
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Public ReadOnly Property parameters_sums() As parameters_sumsDataTable
+        Get
+            Return Me.tableparameters_sums
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Protected Overrides Function GetSchemaSerializable() As Global.System.Xml.Schema.XmlSchema
+        Dim stream As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+        Me.WriteXmlSchema(New Global.System.Xml.XmlTextWriter(stream, Nothing))
+        stream.Position = 0
+        Return Global.System.Xml.Schema.XmlSchema.Read(New Global.System.Xml.XmlTextReader(stream), Nothing)
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Friend Sub InitVars()
+        Me.tabledeposits = CType(MyBase.Tables("deposits"),depositsDataTable)
+        Me.tableparameters = CType(MyBase.Tables("parameters"),parametersDataTable)
+        Me.tableparameters_sums = CType(MyBase.Tables("parameters sums"),parameters_sumsDataTable)
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Private Sub InitClass()
+        Me.DataSetName = "Trading_managerDataSet"
+        Me.Namespace = "http://tempuri.org/Trading_managerDataSet.xsd"
+        MyBase.Tables.Add(New depositsDataTable())
+        MyBase.Tables.Add(New investmentsDataTable())
+        MyBase.Tables.Add(New parametersDataTable())
+        MyBase.Tables.Add(New withdrawalsDataTable())
+        MyBase.Tables.Add(New bets_sumsDataTable())
+        MyBase.Tables.Add(New deposits_sumsDataTable())
+        MyBase.Tables.Add(New parameters_sumsDataTable())
+        MyBase.Tables.Add(New withdrawals_sumsDataTable())
+        Me.InitVars
+        Me.Relations.Add(New Global.System.Data.DataRelation("parametersdeposits", New Global.System.Data.DataColumn() {Me.tableparameters.IDColumn}, New Global.System.Data.DataColumn() {Me.tabledeposits.bankidColumn}, false))
+        Me.Relations.Add(New Global.System.Data.DataRelation("parametersbets", New Global.System.Data.DataColumn() {Me.tableparameters.IDColumn}, New Global.System.Data.DataColumn() {MyBase.Tables("investments").Columns("bankid")}, false))
+        Me.Relations.Add(New Global.System.Data.DataRelation("parameterswithdrawals", New Global.System.Data.DataColumn() {Me.tableparameters.IDColumn}, New Global.System.Data.DataColumn() {MyBase.Tables("withdrawals").Columns("bankid")}, false))
+    End Sub
+    
+    Public Delegate Sub depositsRowChangeEventHandler(ByVal sender As Object, ByVal e As depositsRowChangeEvent)
+    
+    Public Delegate Sub investmentsRowChangeEventHandler(ByVal sender As Object, ByVal e As investmentsRowChangeEvent)
+    
+    Public Delegate Sub parametersRowChangeEventHandler(ByVal sender As Object, ByVal e As parametersRowChangeEvent)
+    
+    Public Delegate Sub withdrawalsRowChangeEventHandler(ByVal sender As Object, ByVal e As withdrawalsRowChangeEvent)
+    
+    Public Delegate Sub bets_sumsRowChangeEventHandler(ByVal sender As Object, ByVal e As bets_sumsRowChangeEvent)
+    
+    Public Delegate Sub deposits_sumsRowChangeEventHandler(ByVal sender As Object, ByVal e As deposits_sumsRowChangeEvent)
+    
+    Public Delegate Sub parameters_sumsRowChangeEventHandler(ByVal sender As Object, ByVal e As parameters_sumsRowChangeEvent)
+    
+    Public Delegate Sub withdrawals_sumsRowChangeEventHandler(ByVal sender As Object, ByVal e As withdrawals_sumsRowChangeEvent)
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
     Partial Public Class depositsDataTable
         Inherits Global.System.Data.DataTable
         Implements Global.System.Collections.IEnumerable
+        
+        Private columnid As Global.System.Data.DataColumn
+        
+        Private columnbankid As Global.System.Data.DataColumn
+        
+        Private columndepdate As Global.System.Data.DataColumn
+        
+        Private columndamount As Global.System.Data.DataColumn
+        
+        Private columncomments As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "deposits"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property idColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnid
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property bankidColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnbankid
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property depdateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columndepdate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property damountColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columndamount
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property commentsColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columncomments
+            End Get
+        End Property
+        
+        Public Event depositsRowChanging As depositsRowChangeEventHandler
+        
+        Public Event depositsRowChanged As depositsRowChangeEventHandler
+        
+        Public Event depositsRowDeleting As depositsRowChangeEventHandler
+        
+        Public Event depositsRowDeleted As depositsRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overridable Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
+            Return Me.Rows.GetEnumerator
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub InitVars()
+            Me.columnid = MyBase.Columns("id")
+            Me.columnbankid = MyBase.Columns("bankid")
+            Me.columndepdate = MyBase.Columns("depdate")
+            Me.columndamount = MyBase.Columns("damount")
+            Me.columncomments = MyBase.Columns("comments")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+            Me.columnid = New Global.System.Data.DataColumn("id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnid)
+            Me.columnbankid = New Global.System.Data.DataColumn("bankid", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnbankid)
+            Me.columndepdate = New Global.System.Data.DataColumn("depdate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columndepdate)
+            Me.columndamount = New Global.System.Data.DataColumn("damount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columndamount)
+            Me.columncomments = New Global.System.Data.DataColumn("comments", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columncomments)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnid}, true))
+            Me.columnid.AutoIncrement = true
+            Me.columnid.AllowDBNull = false
+            Me.columnid.Unique = true
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New depositsRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(depositsRow)
+        End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
