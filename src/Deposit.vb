@@ -2,7 +2,7 @@ Imports System.Windows.Forms
 
 Public Class Deposit
     ''' <summary>
-    ''' 0 until a comma is typed into DepAmount, then 1.
+    ''' 1 while DepAmount holds a comma, else 0.
     ''' </summary>
     Private commadep
     Public avdep As Decimal
@@ -16,6 +16,9 @@ Public Class Deposit
     End Sub
 
     Private Sub DepAmount_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles DepAmount.KeyPress
+
+        ' The flag follows the amount: Delete, pasting or typing over a selection can take the comma away unseen here.
+        commadep = If(DepAmount.Text.Contains(","), 1, 0)
 
         ' Any key is blocked here; the digit check below re-allows digits and backspace.
         If commadep = 0 Then

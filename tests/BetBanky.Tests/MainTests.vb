@@ -106,6 +106,9 @@ Public Class MainTests
         Assert.False(press(ChrW(Keys.Back)))
         Assert.Equal("", window.DepAmount.Text)
         Assert.False(press(","c))
+        ' The comma taken away with the Delete key, which raises no KeyPress.
+        window.DepAmount.Text = "75"
+        Assert.False(press(","c))
         window.Close()
     End Sub
 
